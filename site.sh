@@ -69,7 +69,7 @@ CONF
     echo $! > "$RUN/fastcgi.pid"
     nginx -c "$RUN/nginx.conf"
     for _ in $(seq 1 60); do
-        curl -s -o /dev/null "http://127.0.0.1:$SITE_PORT/signin.aspx" && break
+        curl -sf -o /dev/null "http://127.0.0.1:$SITE_PORT/signin.aspx" && break
         sleep 1
     done
     echo "Site: http://127.0.0.1:$SITE_PORT/passwords/shared/editfolder.aspx"

@@ -160,6 +160,14 @@ Namespace Telerik.Web.UI
             MyBase.AddAttributesToRender(writer)
             If Not Selected Then writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none")
         End Sub
+
+        ' Mono's multi-line TextBox writes the writer's pending indent into its value: the contents go out unindented.
+        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
+            Dim Indent As Integer = writer.Indent
+            writer.Indent = 0
+            MyBase.RenderContents(writer)
+            writer.Indent = Indent
+        End Sub
     End Class
 
 End Namespace

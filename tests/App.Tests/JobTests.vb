@@ -28,7 +28,7 @@ Public Class JobTests
         Assert.Equal("False", Fields("PreventDragDrop"))
         Assert.Equal("True", Fields("ManualFolderPermissions"))
         Assert.Equal("abc123", Fields("APIKey"))
-        Assert.Equal("10.0.0.*", Fields("APIAllowedIPRanges").Trim())
+        Assert.Equal("10.0.0.*", Fields("APIAllowedIPRanges"))
         Assert.Equal("<p>Read <b>me</b></p>", Uri.UnescapeDataString(Fields("RadEditor1")))
     End Sub
 
@@ -86,17 +86,17 @@ Public Class JobTests
     Public Sub SaveUpdatesTheFolderAndEverythingBeneathIt()
         Dim SiteID As Integer = CInt(Scalar("INSERT INTO SiteLocations (SiteLocation) VALUES ('Rome') RETURNING SiteID"))
         Dim Top As Integer = AddFolder("Top", 0, {"TreePath", "\Top"})
-        Dim ID As Integer = AddFolder("Old", Top, {"TreePath", "\Top\Old"})
+        Dim ID As Integer = AddFolder("Old", Top, {"TreePath", "\Top\Old", "APIAllowedIPRanges", "10.0.0.1" & vbCrLf & "192.168.1.*"})
         Dim Child As Integer = AddFolder("Child", ID, {"TreePath", "\Top\Old\Child"})
         Dim Grandchild As Integer = AddFolder("Grandchild", Child, {"TreePath", "\Top\Old\Child\Grandchild"})
         Dim Page As PageClient = Opened(ID, "A")
 
         Assert.Equal(HttpStatusCode.OK, Page.PostBack("SaveButton", New Dictionary(Of String, String) From {
             {"Folder", "New"}, {"Description", "Renamed"}, {"Sites", SiteID.ToString}, {"PreventDragDrop", "False"},
-            {"APIKey", "k1"}, {"APIAllowedIPRanges", "10.1.*.*"}, {"RadEditor1", Uri.EscapeDataString("<p>How to</p>")},
+            {"APIKey", "k1"}, {"RadEditor1", Uri.EscapeDataString("<p>How to</p>")},
             {"Permalink", "http://127.0.0.1:8080/fid=new-" & ID}}))
 
-        Assert.Equal("New|Renamed|False|k1|10.1.*.*|<p>How to</p>|new-" & ID, Scalar("SELECT concat_ws('|', PasswordList, Description, " &
+        Assert.Equal("New|Renamed|False|k1|10.0.0.1" & vbCrLf & "192.168.1.*|<p>How to</p>|new-" & ID, Scalar("SELECT concat_ws('|', PasswordList, Description, " &
             "PreventDragDrop::text, APIKey, APIAllowedIPRanges, Guide, CustomPermalink) FROM PasswordLists WHERE PasswordListID = @p0", ID).Replace("false", "False"))
         Assert.Equal("\Top\New\Child\Grandchild", Scalar("SELECT TreePath FROM PasswordLists WHERE PasswordListID = @p0", Grandchild))
         Assert.Equal(0L, Scalar("SELECT count(*) FROM PasswordLists WHERE PasswordListID IN (@p0, @p1, @p2) AND SiteID <> @p3", ID, Child, Grandchild, SiteID))

@@ -75,7 +75,7 @@ Public Class PageClient
                     Dim Chosen = If(Options.FirstOrDefault(Function(o) o.ContainsKey("selected")), Options.FirstOrDefault)
                     Value = If(Chosen Is Nothing, "", Chosen("value"))
                 Case "textarea"
-                    Value = Regex.Replace(HttpUtility.HtmlDecode(Tag.Groups(3).Value), "^\r?\n", "")
+                    Value = Regex.Replace(Regex.Replace(HttpUtility.HtmlDecode(Tag.Groups(3).Value), "^\r?\n", ""), "\r?\n", vbCrLf)
             End Select
             Fields(Attributes("name")) = Value
         Next
