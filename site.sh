@@ -72,6 +72,7 @@ CONF
         curl -sf -o /dev/null "http://127.0.0.1:$SITE_PORT/signin.aspx" && break
         sleep 1
     done
+    curl -sf -o /dev/null "http://127.0.0.1:$SITE_PORT/signin.aspx" || { echo "The site did not answer: see $RUN/fastcgi.log" >&2; exit 1; }
     echo "Site: http://127.0.0.1:$SITE_PORT/passwords/shared/editfolder.aspx"
 }
 

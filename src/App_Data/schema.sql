@@ -12,7 +12,7 @@ CREATE TABLE PasswordLists (
     ManualFolderPermissions boolean NOT NULL DEFAULT false,
     PropagatePermissions boolean NOT NULL DEFAULT false,
     CustomPermalink varchar(100) UNIQUE,
-    APIKey varchar(50) NOT NULL DEFAULT '',
+    APIKey text NOT NULL DEFAULT '',
     APIAllowedIPRanges text NOT NULL DEFAULT '',
     Guide text NOT NULL DEFAULT ''
 );

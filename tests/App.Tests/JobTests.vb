@@ -90,13 +90,14 @@ Public Class JobTests
         Dim Child As Integer = AddFolder("Child", ID, {"TreePath", "\Top\Old\Child"})
         Dim Grandchild As Integer = AddFolder("Grandchild", Child, {"TreePath", "\Top\Old\Child\Grandchild"})
         Dim Page As PageClient = Opened(ID, "A")
+        Dim Key As String = String.Concat(Enumerable.Repeat("0123456789abcdef", 4))
 
         Assert.Equal(HttpStatusCode.OK, Page.PostBack("SaveButton", New Dictionary(Of String, String) From {
             {"Folder", "New"}, {"Description", "Renamed"}, {"Sites", SiteID.ToString}, {"PreventDragDrop", "False"},
-            {"APIKey", "k1"}, {"RadEditor1", Uri.EscapeDataString("<p>How to</p>")},
+            {"APIKey", Key}, {"RadEditor1", Uri.EscapeDataString("<p>How to</p>")},
             {"Permalink", "http://127.0.0.1:8080/fid=new-" & ID}}))
 
-        Assert.Equal("New|Renamed|False|k1|10.0.0.1" & vbCrLf & "192.168.1.*|<p>How to</p>|new-" & ID, Scalar("SELECT concat_ws('|', PasswordList, Description, " &
+        Assert.Equal("New|Renamed|False|" & Key & "|10.0.0.1" & vbCrLf & "192.168.1.*|<p>How to</p>|new-" & ID, Scalar("SELECT concat_ws('|', PasswordList, Description, " &
             "PreventDragDrop::text, APIKey, APIAllowedIPRanges, Guide, CustomPermalink) FROM PasswordLists WHERE PasswordListID = @p0", ID).Replace("false", "False"))
         Assert.Equal("\Top\New\Child\Grandchild", Scalar("SELECT TreePath FROM PasswordLists WHERE PasswordListID = @p0", Grandchild))
         Assert.Equal(0L, Scalar("SELECT count(*) FROM PasswordLists WHERE PasswordListID IN (@p0, @p1, @p2) AND SiteID <> @p3", ID, Child, Grandchild, SiteID))
