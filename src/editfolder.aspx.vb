@@ -36,8 +36,7 @@ Partial Class passwords_shared_editfolder
             If Session("NavigatedFromAdministration") = "True" Then
                 ' do nothing
             Else
-                Dim dt As New DataTable
-                dt = QueryPasswordListAccess(New String() {Session("PasswordListID")})
+                Dim dt As DataTable = QueryPasswordListAccess(New String() {Session("PasswordListID")})
 
                 If dt.Rows.Count = 0 Then
                     Response.Redirect("/error/insufficientpermissions.aspx")
@@ -117,10 +116,7 @@ Partial Class passwords_shared_editfolder
     End Sub
 
     Protected Sub GenerateNewKeyButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GenerateNewKeyButton.Click
-        Dim NewAPIKey As String = ""
-
-        NewAPIKey = RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
-        APIKey.Text = NewAPIKey
+        APIKey.Text = RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
     End Sub
 
     Sub QuerySites()
@@ -151,13 +147,11 @@ Partial Class passwords_shared_editfolder
 
     Sub HideShowButtons()
 
-        Dim AccessType As String = ""
         Dim Access As String = "G"
         Dim ParentFolderID As Boolean = True
         Dim Propagate As Boolean = False
 
-        Dim dt As New DataTable
-        dt = QueryPasswordListAccess(New String() {Session("PasswordListID")})
+        Dim dt As DataTable = QueryPasswordListAccess(New String() {Session("PasswordListID")})
 
         If dt.Rows.Count = 0 Then
             ' Save Button
@@ -306,12 +300,10 @@ Partial Class passwords_shared_editfolder
     End Sub
 
     Sub PopulateFields()
-        Dim PasswordList As String = ""
-        Dim dt As New DataTable
-        dt = QueryPasswordLists(New String() {Session("PasswordListID")})
+        Dim dt As DataTable = QueryPasswordLists(New String() {Session("PasswordListID")})
 
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & MethodBase.GetCurrentMethod.Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & MethodBase.GetCurrentMethod.Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             Dim dr As DataRow
@@ -375,7 +367,7 @@ Partial Class passwords_shared_editfolder
 
         Dim Script As String
         Script = "displayPopupMessage('Changes to Folder successfully saved.')"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script.ToString, True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script, True)
     End Sub
 
     Protected Sub SaveAndCloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveAndCloseButton.Click
@@ -392,7 +384,7 @@ Partial Class passwords_shared_editfolder
 
         Dim Script As String
         Script = "FolderSaved();"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script.ToString, True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script, True)
     End Sub
 
     Protected Sub DeleteButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
@@ -423,8 +415,7 @@ Partial Class passwords_shared_editfolder
     End Sub
 
     Private Sub DisablePropagationButton_Click(sender As Object, e As EventArgs) Handles DisablePropagationButton.Click
-        Dim dt As New DataTable
-        dt = CFP_QueryNestedNodesToProcess(Session("PasswordListID"), "")
+        Dim dt As DataTable = CFP_QueryNestedNodesToProcess(Session("PasswordListID"), "")
 
         For Each dr As DataRow In dt.Rows
             DisablePermissionPropagation(dr("PasswordListID"))
@@ -433,7 +424,7 @@ Partial Class passwords_shared_editfolder
 
         Dim Script As String
         Script = "PropagationDisabled();"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script.ToString, True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", Script, True)
     End Sub
 
 
