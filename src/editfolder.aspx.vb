@@ -148,7 +148,7 @@ Partial Class passwords_shared_editfolder
     Sub HideShowButtons()
 
         Dim Access As String = "G"
-        Dim ParentFolderID As Boolean = True
+        Dim TopLevelFolder As Boolean = True
         Dim Propagate As Boolean = False
 
         Dim dt As DataTable = QueryPasswordListAccess(New String() {Session("PasswordListID")})
@@ -181,9 +181,9 @@ Partial Class passwords_shared_editfolder
                 Session("PropagatePermissions") = dr("PropagatePermissions")
                 Session("ParentFolderPropagatingPermissions") = CheckIfParentFolderPropagatingPermissions(dr("ParentListID").ToString, False)
                 If dr("ParentListID").ToString = "0" Then
-                    ParentFolderID = True
+                    TopLevelFolder = True
                 Else
-                    ParentFolderID = False
+                    TopLevelFolder = False
                 End If
             Next
         End If
@@ -241,7 +241,7 @@ Partial Class passwords_shared_editfolder
                 If Propagate Then
                     ManualFolderPermissionsDiv.Visible = False
 
-                    If ParentFolderID Then
+                    If TopLevelFolder Then
                         InheritPermissionsDiv1.Visible = False
                         InheritPermissionsDiv2.Visible = True
                         InheritPermissionsDiv3.Visible = False
